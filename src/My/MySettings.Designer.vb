@@ -55,4 +55,14 @@ Namespace My
             End Set
         End Property
     End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module MySettingsProperty
+
+        Friend ReadOnly Property Settings() As Global.ColorBoy.My.MySettings
+            Get
+                Return Global.ColorBoy.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
