@@ -24,7 +24,11 @@ Public Class FormTests
 
     <Fact>
     Public Sub Start_PlacesForm1AsTheSettingSaysAndIsReady()
-        Using form As Form1 = OpenForm1("BottomLeft")
+        My.Settings.StartPosition = "BottomLeft"
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        GetType(My.MyApplication).GetMethod("OnCreateMainForm", flags).Invoke(My.Application, Nothing)
+        Using form As Form1 = CType(GetType(My.MyApplication).GetProperty("MainForm", flags).GetValue(My.Application), Form1)
+            form.Show()
             Assert.Equal(New Point(0, Screen.PrimaryScreen.WorkingArea.Height - form.Height), form.Location)
             Assert.Equal("Ready for action", form.ToolStripStatusLabel1.Text)
         End Using
@@ -79,7 +83,7 @@ Public Class FormTests
             swatch.PerformClick()
             Assert.Equal("#FFA500", form.hextxt.Text)
             Assert.Equal({"255", "165", "0"}, {form.redtxt.Text, form.greentxt.Text, form.bluetxt.Text})
-            Assert.Equal(Color.Orange, form.Panel1.BackColor)
+            Assert.Equal(Color.Orange.ToArgb(), form.Panel1.BackColor.ToArgb())
             Assert.Equal("Color selected", form.ToolStripStatusLabel1.Text)
             Assert.Equal("#FFA500", Clipboard.GetText())
         End Using
