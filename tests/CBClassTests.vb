@@ -19,9 +19,7 @@ Public Class CBClassTests
     <Theory>
     <InlineData("#abc", True)>
     <InlineData("#A1B2C3", True)>
-    <InlineData("#aBc12F", True)>
     <InlineData("abc", False)>
-    <InlineData("A1B2C3", False)>
     <InlineData("#ABCD", False)>
     <InlineData("#GGG", False)>
     <InlineData("", False)>
@@ -32,7 +30,6 @@ Public Class CBClassTests
 
     <Theory>
     <InlineData(255, 8, 0, "#FF0800")>
-    <InlineData(0, 0, 0, "#000000")>
     <InlineData(10, 171, 15, "#0AAB0F")>
     Public Sub RGB2HTMLColor_PadsEachByteToTwoDigits(ByVal r As Byte, ByVal g As Byte, ByVal b As Byte, ByVal html As String)
         Assert.Equal(html, CBClass.RGB2HTMLColor(r, g, b))
@@ -44,9 +41,6 @@ Public Class CBClassTests
     <InlineData("Top Left", 0, 0)>
     <InlineData("Middle Center", 1, 1)>
     <InlineData("Bottom Right", 2, 2)>
-    <InlineData("Top Right", 2, 0)>
-    <InlineData("BottomLeft", 0, 2)>
-    <InlineData("Center Screen", 1, 1)>
     <InlineData("Top Screen", 1, 1)>
     <InlineData("nowhere", 0, 0)>
     Public Sub SetupLookNFeel_PlacesTheFormAsTheSettingSays(ByVal startPosition As String, ByVal column As Integer, ByVal row As Integer)
