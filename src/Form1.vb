@@ -50,6 +50,7 @@ Public Class Form1
             Dim mybmp As Bitmap
             mybmp = New Bitmap(1, 1)
             Dim mycolor As Color = mybmp.GetPixel(0, 0)
+            mybmp.Dispose()
 
             redtxt.Text = Panel1.BackColor.R.ToString
             greentxt.Text = Panel1.BackColor.G.ToString
@@ -106,6 +107,8 @@ Public Class Form1
         myGraph.CopyFromScreen(New Point(Windows.Forms.Control.MousePosition.X, Windows.Forms.Control.MousePosition.Y), New Point(0, 0), mybmp.Size)
 
         Dim mycolor As Color = mybmp.GetPixel(0, 0)
+        myGraph.Dispose()
+        mybmp.Dispose()
         Panel1.BackColor = mycolor
         redtxt.Text = mycolor.R.ToString
         greentxt.Text = mycolor.G.ToString

@@ -70,6 +70,16 @@ Public Class FormTests
             Assert.Equal("Pick Color (F6)", form.startpick.Text)
             Assert.False(form.TopMost)
             Assert.Equal("#123456", Clipboard.GetText())
+
+            ' Each tick releases its bitmap and graphics: 3000 ticks held about 5 MB when they did not.
+            Dim tick As Reflection.MethodInfo = GetType(Form1).GetMethod("Picker_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim own As Process = Process.GetCurrentProcess()
+            Dim before As Long = own.WorkingSet64
+            For i As Integer = 1 To 3000
+                tick.Invoke(form, {Nothing, EventArgs.Empty})
+            Next
+            own.Refresh()
+            Assert.InRange(own.WorkingSet64 - before, Long.MinValue, 2000000L)
         End Using
     End Sub
 
