@@ -28,10 +28,10 @@ Public Class CBClass
     ''' Each byte becomes two uppercase hex digits, so (255, 8, 0) gives "#FF0800".
     ''' </summary>
     Public Shared Function RGB2HTMLColor(ByVal R As Byte, ByVal G As Byte, ByVal B As Byte) As String
-        On Error GoTo L0
-        Dim sR As Object
-        Dim sG As Object
-        Dim sB As Object
+        On Error GoTo ErrorHandler
+        Dim sR As String
+        Dim sG As String
+        Dim sB As String
 
         sR = Hex(R)
         ' Values below 16 give one digit and need a leading zero.
@@ -51,7 +51,7 @@ Public Class CBClass
 
         Return "#" & sR & sG & sB
 
-L0:
+ErrorHandler:
     End Function
 
 
