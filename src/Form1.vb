@@ -47,11 +47,6 @@ Public Class Form1
         If vldRegex(hextxt.Text) Then
             Panel1.BackColor = ColorTranslator.FromHtml(hextxt.Text)
 
-            Dim mybmp As Bitmap
-            mybmp = New Bitmap(1, 1)
-            Dim mycolor As Color = mybmp.GetPixel(0, 0)
-            mybmp.Dispose()
-
             redtxt.Text = Panel1.BackColor.R.ToString
             greentxt.Text = Panel1.BackColor.G.ToString
             bluetxt.Text = Panel1.BackColor.B.ToString
@@ -104,7 +99,7 @@ Public Class Form1
         myGraph = Graphics.FromImage(mybmp)
         ' MousePosition is in screen coordinates, and copying a 1x1 block puts exactly the pixel
         ' under the pointer at (0,0) of the bitmap.
-        myGraph.CopyFromScreen(New Point(Windows.Forms.Control.MousePosition.X, Windows.Forms.Control.MousePosition.Y), New Point(0, 0), mybmp.Size)
+        myGraph.CopyFromScreen(MousePosition, New Point(0, 0), mybmp.Size)
 
         Dim mycolor As Color = mybmp.GetPixel(0, 0)
         myGraph.Dispose()
